@@ -1,0 +1,9 @@
+namespace Nbis
+{
+	public class Wsq
+	{
+		public Wsq()
+		{
+		}
+	}
+}
