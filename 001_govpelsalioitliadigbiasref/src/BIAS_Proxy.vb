@@ -453,3 +453,96 @@ Partial Public Class BiometricDataElementType
     Public Property BDBFormatType As Long
 #End Region
 End Class
+
+''' <summary>
+''' The biometric type (or types) of a BDB, kept as the nodes the serializer hands it, like BiographicDataSetType.
+''' </summary>
+<System.Xml.Serialization.XmlSchemaProvider("ExportSchema")>
+<System.CodeDom.Compiler.GeneratedCode("System.Runtime.Serialization", "3.0.0.0")>
+<DebuggerStepThrough()>
+Public Class MultipleTypesType
+    Implements System.Xml.Serialization.IXmlSerializable
+
+    Private Shared typeName As New System.Xml.XmlQualifiedName("MultipleTypesType", "http://docs.oasis-open.org/bias/ns/biaspatronformat-1.0/")
+
+    Public Property Nodes As System.Xml.XmlNode()
+
+    Public Sub ReadXml(reader As System.Xml.XmlReader) Implements System.Xml.Serialization.IXmlSerializable.ReadXml
+        Me.Nodes = XmlSerializableServices.ReadNodes(reader)
+    End Sub
+
+    Public Sub WriteXml(writer As System.Xml.XmlWriter) Implements System.Xml.Serialization.IXmlSerializable.WriteXml
+        XmlSerializableServices.WriteNodes(writer, Me.Nodes)
+    End Sub
+
+    Public Function GetSchema() As System.Xml.Schema.XmlSchema Implements System.Xml.Serialization.IXmlSerializable.GetSchema
+        Return Nothing
+    End Function
+
+    Public Shared Function ExportSchema(schemas As System.Xml.Schema.XmlSchemaSet) As System.Xml.XmlQualifiedName
+        XmlSerializableServices.AddDefaultSchema(schemas, typeName)
+        Return typeName
+    End Function
+End Class
+
+''' <summary>
+''' The biometric subtype of a BDB, kept as nodes like MultipleTypesType.
+''' </summary>
+<System.Xml.Serialization.XmlSchemaProvider("ExportSchema")>
+<System.CodeDom.Compiler.GeneratedCode("System.Runtime.Serialization", "3.0.0.0")>
+<DebuggerStepThrough()>
+Public Class SubtypeType
+    Implements System.Xml.Serialization.IXmlSerializable
+
+    Private Shared typeName As New System.Xml.XmlQualifiedName("SubtypeType", "http://docs.oasis-open.org/bias/ns/biaspatronformat-1.0/")
+
+    Public Property Nodes As System.Xml.XmlNode()
+
+    Public Sub ReadXml(reader As System.Xml.XmlReader) Implements System.Xml.Serialization.IXmlSerializable.ReadXml
+        Me.Nodes = XmlSerializableServices.ReadNodes(reader)
+    End Sub
+
+    Public Sub WriteXml(writer As System.Xml.XmlWriter) Implements System.Xml.Serialization.IXmlSerializable.WriteXml
+        XmlSerializableServices.WriteNodes(writer, Me.Nodes)
+    End Sub
+
+    Public Function GetSchema() As System.Xml.Schema.XmlSchema Implements System.Xml.Serialization.IXmlSerializable.GetSchema
+        Return Nothing
+    End Function
+
+    Public Shared Function ExportSchema(schemas As System.Xml.Schema.XmlSchemaSet) As System.Xml.XmlQualifiedName
+        XmlSerializableServices.AddDefaultSchema(schemas, typeName)
+        Return typeName
+    End Function
+End Class
+
+''' <summary>
+''' The XML content of an XML_BIR, kept as nodes like MultipleTypesType.
+''' </summary>
+<System.Xml.Serialization.XmlSchemaProvider("ExportSchema")>
+<System.CodeDom.Compiler.GeneratedCode("System.Runtime.Serialization", "3.0.0.0")>
+<DebuggerStepThrough()>
+Public Class BIRType
+    Implements System.Xml.Serialization.IXmlSerializable
+
+    Private Shared typeName As New System.Xml.XmlQualifiedName("BIRType", "http://docs.oasis-open.org/bias/ns/biaspatronformat-1.0/")
+
+    Public Property Nodes As System.Xml.XmlNode()
+
+    Public Sub ReadXml(reader As System.Xml.XmlReader) Implements System.Xml.Serialization.IXmlSerializable.ReadXml
+        Me.Nodes = XmlSerializableServices.ReadNodes(reader)
+    End Sub
+
+    Public Sub WriteXml(writer As System.Xml.XmlWriter) Implements System.Xml.Serialization.IXmlSerializable.WriteXml
+        XmlSerializableServices.WriteNodes(writer, Me.Nodes)
+    End Sub
+
+    Public Function GetSchema() As System.Xml.Schema.XmlSchema Implements System.Xml.Serialization.IXmlSerializable.GetSchema
+        Return Nothing
+    End Function
+
+    Public Shared Function ExportSchema(schemas As System.Xml.Schema.XmlSchemaSet) As System.Xml.XmlQualifiedName
+        XmlSerializableServices.AddDefaultSchema(schemas, typeName)
+        Return typeName
+    End Function
+End Class

@@ -991,6 +991,56 @@ Public Class BiographicDataType
     End Class
 End Class
 
+''' <summary>
+''' The data contract serializer hands this type the raw XML. Its content is kept as nodes and not
+''' bound to members.
+''' </summary>
+<System.Xml.Serialization.XmlRootAttribute(IsNullable:=False, [Namespace]:="http://docs.oasis-open.org/bias/ns/bias-1.0/"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0"), _
+ System.Xml.Serialization.XmlSchemaProviderAttribute("ExportSchema")> _
+Public Class BiographicDataSetType
+    Implements System.Xml.Serialization.IXmlSerializable
+
+    Private nodesField() As System.Xml.XmlNode
+
+    ''' <summary>
+    ''' The qualified name returned to schema export. It must match the contract name and namespace
+    ''' the service expects for this element.
+    ''' </summary>
+    Private Shared typeName As System.Xml.XmlQualifiedName = New System.Xml.XmlQualifiedName("BiographicDataSetType", "http://docs.oasis-open.org/bias/ns/bias-1.0/")
+
+    Public Property Nodes() As System.Xml.XmlNode()
+        Get
+            Return Me.nodesField
+        End Get
+        Set(ByVal value As System.Xml.XmlNode())
+            Me.nodesField = value
+        End Set
+    End Property
+
+    Public Sub ReadXml(ByVal reader As System.Xml.XmlReader) Implements System.Xml.Serialization.IXmlSerializable.ReadXml
+        ' Keeps whatever child nodes the reader holds. Nothing in this class checks their
+        ' structure.
+        Me.nodesField = XmlSerializableServices.ReadNodes(reader)
+    End Sub
+
+    Public Sub WriteXml(ByVal writer As System.Xml.XmlWriter) Implements System.Xml.Serialization.IXmlSerializable.WriteXml
+        XmlSerializableServices.WriteNodes(writer, Me.Nodes)
+    End Sub
+
+    Public Function GetSchema() As System.Xml.Schema.XmlSchema Implements System.Xml.Serialization.IXmlSerializable.GetSchema
+        ' Returns Nothing because the schema comes from ExportSchema through XmlSchemaProvider.
+        Return Nothing
+    End Function
+
+    Public Shared Function ExportSchema(ByVal schemas As System.Xml.Schema.XmlSchemaSet) As System.Xml.XmlQualifiedName
+        ' Adds a permissive schema under typeName, since the content is opaque nodes.
+        XmlSerializableServices.AddDefaultSchema(schemas, typeName)
+        Return typeName
+    End Function
+End Class
+
 
 ''' <summary>
 ''' The wire order is BIRList, BIR, InputBIR, ReferenceBIR, then BiometricDataList. All of them are

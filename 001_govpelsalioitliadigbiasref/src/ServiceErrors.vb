@@ -1,5 +1,9 @@
 Imports System.Runtime.Serialization
 
+<DataContract(Name:="ServiceError", Namespace:="http://docs.oasis-open.org/bias/ns/bias-1.0/")> _
+Public Class ServiceError
+End Class
+
 ''' <summary>
 ''' Error types add no members of their own. Each one exists only so its contract name can be told
 ''' apart, which means that name has to stay stable for existing clients.

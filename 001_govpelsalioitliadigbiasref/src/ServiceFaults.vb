@@ -1,5 +1,9 @@
 Imports System.Runtime.Serialization
 
+<DataContract(Name:="ServiceFault", Namespace:="http://docs.oasis-open.org/bias/ns/bias-1.0/")> _
+Public Class ServiceFault
+End Class
+
 
 
 ''' <summary>
@@ -12,7 +16,7 @@ Public Class InvalidProcessingOptionFault
 
 End Class
 
-<DataContract(Name:="InvalidProcessingOptionFault", Namespace:="http://docs.oasis-open.org/bias/ns/bias-1.0/")> _
+<DataContract(Name:="RequestDeniedFault", Namespace:="http://docs.oasis-open.org/bias/ns/bias-1.0/")> _
 Public Class RequestDeniedFault
     Inherits ServiceFault
 
