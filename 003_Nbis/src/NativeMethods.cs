@@ -33,6 +33,7 @@ internal class NativeMethods
 	[MethodImpl(MethodImplOptions.Unmanaged)]
 	internal unsafe extern static void free(void* p0);
 
+	[DllImport("nbis", CallingConvention = CallingConvention.Cdecl)]
 	[MethodImpl(MethodImplOptions.Unmanaged | MethodImplOptions.PreserveSig)]
 	internal unsafe extern static int wsq_decode_mem(byte** p0, int* p1, int* p2, int* p3, int* p4, int* p5, byte* p6, int p7);
 
@@ -54,4 +55,24 @@ internal class NativeMethods
 		int result = _strnicmp(__sz1, __sz2, __sizeMaxCompare);
 		return result;
 	}
+}
+
+internal struct xyt_struct
+{
+}
+
+internal struct xytq_struct
+{
+}
+
+internal struct seg_rec_coords
+{
+}
+
+internal struct minutiae
+{
+}
+
+internal struct lfsparms
+{
 }

@@ -1,0 +1,6 @@
+namespace Nbis
+{
+	public enum Finger
+	{
+	}
+}
