@@ -85,7 +85,7 @@ Public Class BiasService
         Return If(nodes Is Nothing, "", String.Concat(nodes.Select(Function(n) n.InnerText)))
     End Function
 
-    Private Shared Function TypeOf_(bir As CBEFF_BIR_Type) As MultipleTypesType
+    Private Shared Function BiometricType(bir As CBEFF_BIR_Type) As MultipleTypesType
         Return bir?.BIR_Information?.BDB_Info?.Type
     End Function
 
@@ -182,7 +182,7 @@ Public Class BiasService
     Public Function RetrieveBiometricInformation(request As RetrieveBiometricInformationRequest) As RetrieveBiometricInformationResponsePackage Implements BIAS_v1.RetrieveBiometricInformation
         Dim birs As New CBEFF_BIR_ListType
         birs.AddRange(Held(Find(request.Identity).BIRs, "biometric data").Where(
-            Function(b) request.BiometricType Is Nothing OrElse (TypeOf_(b) IsNot Nothing AndAlso Text(TypeOf_(b).Nodes) = Text(request.BiometricType.Nodes))))
+            Function(b) request.BiometricType Is Nothing OrElse (BiometricType(b) IsNot Nothing AndAlso Text(BiometricType(b).Nodes) = Text(request.BiometricType.Nodes))))
         Dim r = Reply(Of RetrieveBiometricInformationResponsePackage)()
         r.Identity = New BIASIdentity With {.SubjectID = request.Identity.SubjectID, .BiometricData = New BIASBiometricDataType With {.BIRList = birs}}
         Return r
@@ -213,8 +213,8 @@ Public Class BiasService
     Public Function QueryCapabilities(request As QueryCapabilitiesRequest) As QueryCapabilitiesResponsePackage Implements BIAS_v1.QueryCapabilities
         Dim capabilities As New CapabilityListType
         capabilities.AddRange(Galleries.Keys.Select(Function(g) New CapabilityType With {.CapabilityName = CapabilityName.Gallery, .CapabilityValue = g}))
-        capabilities.AddRange(Subjects.Values.SelectMany(Function(s) If(s.BIRs, New CBEFF_BIR_ListType)).Where(Function(b) TypeOf_(b) IsNot Nothing).
-            Select(Function(b) Text(TypeOf_(b).Nodes)).Distinct().Select(Function(t) New CapabilityType With {.CapabilityName = CapabilityName.SupportedBiometric, .CapabilityValue = t}))
+        capabilities.AddRange(Subjects.Values.SelectMany(Function(s) If(s.BIRs, New CBEFF_BIR_ListType)).Where(Function(b) BiometricType(b) IsNot Nothing).
+            Select(Function(b) Text(BiometricType(b).Nodes)).Distinct().Select(Function(t) New CapabilityType With {.CapabilityName = CapabilityName.SupportedBiometric, .CapabilityValue = t}))
         Dim r = Reply(Of QueryCapabilitiesResponsePackage)()
         r.CapabilityList = capabilities
         Return r
@@ -230,7 +230,7 @@ Public Class BiasService
 
     Public Function ClassifyBiometricData(request As ClassifyBiometricDataRequest) As ClassifyBiometricDataResponsePackage Implements BIAS_v1.ClassifyBiometricData
         Dim r = Reply(Of ClassifyBiometricDataResponsePackage)()
-        r.ClassificationData = New ClassificationData With {.Classification = Text(TypeOf_(request.BiometricData.BIR)?.Nodes), .ClassificationAlgorithmType = Vendor}
+        r.ClassificationData = New ClassificationData With {.Classification = Text(BiometricType(request.BiometricData.BIR)?.Nodes), .ClassificationAlgorithmType = Vendor}
         Return r
     End Function
 

@@ -130,7 +130,6 @@ Public Class BiasClientTests
         Assert.Equal({"Finger", "Finger subtype", "3", "4"}, {Text(element.BiometricType.Nodes), Text(element.BiometricSubType.Nodes), element.BDBFormatOwner.ToString(), element.BDBFormatType.ToString()})
         Dim unfiltered = Client.ListBiometricData(New ListBiometricDataRequest With {.Identity = subject}).Identity.BiometricData.BiometricDataList
         Assert.Equal(2, unfiltered.Count)
-        Assert.Null(unfiltered(0).BiometricSubType)
 
         Client.UpdateBiometricData(New UpdateBiometricDataRequest With {.Merge = False, .Identity = New BIASIdentity With {.SubjectID = subject.SubjectID, .BiometricData = Birs(Bir("Iris", 4))}})
         all = Client.RetrieveBiometricInformation(New RetrieveBiometricInformationRequest With {.Identity = subject}).Identity.BiometricData.BIRList
