@@ -4,7 +4,7 @@ namespace Nbis
 {
 	public class NbisException : ApplicationException
 	{
-		private int dy;
+		private int errorCode;
 
 		public NbisException(int errorCode, string message)
 			: base(message)
@@ -16,12 +16,11 @@ namespace Nbis
 		{
 			get
 			{
-				int result = dy;
-				return result;
+				return errorCode;
 			}
 			set
 			{
-				dy = value;
+				errorCode = value;
 			}
 		}
 	}

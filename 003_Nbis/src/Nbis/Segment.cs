@@ -2,26 +2,25 @@ namespace Nbis
 {
 	public class Segment
 	{
-		private int dt;
+		private int width;
 
-		private int du;
+		private int height;
 
-		private int dv;
+		private int originX;
 
-		private int dw;
+		private int originY;
 
-		private float dx;
+		private float rotation;
 
 		public int Width
 		{
 			get
 			{
-				int result = dt;
-				return result;
+				return width;
 			}
 			set
 			{
-				dt = value;
+				width = value;
 			}
 		}
 
@@ -29,12 +28,11 @@ namespace Nbis
 		{
 			get
 			{
-				int result = du;
-				return result;
+				return height;
 			}
 			set
 			{
-				du = value;
+				height = value;
 			}
 		}
 
@@ -42,12 +40,11 @@ namespace Nbis
 		{
 			get
 			{
-				int result = dv;
-				return result;
+				return originX;
 			}
 			set
 			{
-				dv = value;
+				originX = value;
 			}
 		}
 
@@ -55,12 +52,11 @@ namespace Nbis
 		{
 			get
 			{
-				int result = dw;
-				return result;
+				return originY;
 			}
 			set
 			{
-				dw = value;
+				originY = value;
 			}
 		}
 
@@ -68,12 +64,11 @@ namespace Nbis
 		{
 			get
 			{
-				float result = dx;
-				return result;
+				return rotation;
 			}
 			set
 			{
-				dx = value;
+				rotation = value;
 			}
 		}
 	}

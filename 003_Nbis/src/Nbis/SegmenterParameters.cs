@@ -1,42 +1,34 @@
-using System.Runtime.InteropServices;
-
 namespace Nbis
 {
 	public class SegmenterParameters
 	{
-		private bool dq;
+		private bool isInked;
 
-		private bool dr;
+		private bool permitRotation;
 
-		private Finger ds;
+		private Finger targetFingers;
 
 		public bool IsInked
 		{
-			[return: MarshalAs(UnmanagedType.U1)]
 			get
 			{
-				bool result = dq;
-				return result;
+				return isInked;
 			}
-			[param: MarshalAs(UnmanagedType.U1)]
 			set
 			{
-				dq = value;
+				isInked = value;
 			}
 		}
 
 		public bool PermitRotation
 		{
-			[return: MarshalAs(UnmanagedType.U1)]
 			get
 			{
-				bool result = dr;
-				return result;
+				return permitRotation;
 			}
-			[param: MarshalAs(UnmanagedType.U1)]
 			set
 			{
-				dr = value;
+				permitRotation = value;
 			}
 		}
 
@@ -44,12 +36,11 @@ namespace Nbis
 		{
 			get
 			{
-				Finger result = ds;
-				return result;
+				return targetFingers;
 			}
 			set
 			{
-				ds = value;
+				targetFingers = value;
 			}
 		}
 	}
