@@ -27,15 +27,15 @@ internal class NativeMethods
 
 	[DllImport("MSVCR100.dll", CallingConvention = CallingConvention.Cdecl, SetLastError = true)]
 	[MethodImpl(MethodImplOptions.Unmanaged)]
-	internal unsafe extern static void* malloc(uint p0);
+	internal unsafe extern static void* malloc(uint size);
 
 	[DllImport("MSVCR100.dll", CallingConvention = CallingConvention.Cdecl, SetLastError = true)]
 	[MethodImpl(MethodImplOptions.Unmanaged)]
-	internal unsafe extern static void free(void* p0);
+	internal unsafe extern static void free(void* block);
 
 	[DllImport("nbis", CallingConvention = CallingConvention.Cdecl)]
 	[MethodImpl(MethodImplOptions.Unmanaged | MethodImplOptions.PreserveSig)]
-	internal unsafe extern static int wsq_decode_mem(byte** p0, int* p1, int* p2, int* p3, int* p4, int* p5, byte* p6, int p7);
+	internal unsafe extern static int wsq_decode_mem(byte** raster, int* width, int* height, int* depth, int* ppi, int* lossy, byte* wsq, int length);
 
 	[MethodImpl(MethodImplOptions.Unmanaged | MethodImplOptions.PreserveSig)]
 	internal unsafe extern static int read_and_decode_grayscale_image(sbyte* p0, int* p1, byte** p2, int* p3, int* p4, int* p5, int* p6, int* p7);
@@ -48,12 +48,11 @@ internal class NativeMethods
 
 	[DllImport("MSVCR100.dll", CallingConvention = CallingConvention.Cdecl, SetLastError = true)]
 	[MethodImpl(MethodImplOptions.Unmanaged)]
-	internal unsafe extern static void* memcpy(void* p0, void* p1, uint p2);
+	internal unsafe extern static void* memcpy(void* destination, void* source, uint count);
 
 	internal unsafe static int strncasecmp(sbyte* __sz1, sbyte* __sz2, uint __sizeMaxCompare)
 	{
-		int result = _strnicmp(__sz1, __sz2, __sizeMaxCompare);
-		return result;
+		return _strnicmp(__sz1, __sz2, __sizeMaxCompare);
 	}
 }
 

@@ -8,13 +8,12 @@ namespace Nbis
 	{
 		public static int DetermineImageDepth(Bitmap image)
 		{
-			int result = image.PixelFormat switch
+			return image.PixelFormat switch
 			{
 				System.Drawing.Imaging.PixelFormat.Format8bppIndexed => 8, 
 				System.Drawing.Imaging.PixelFormat.Format16bppGrayScale => 16, 
 				_ => throw new ApplicationException("Unsupported image format."), 
 			};
-			return result;
 		}
 
 		public static void CheckReadAndDecodeGreyscaleImageOutcome(int return_value)
@@ -36,23 +35,23 @@ namespace Nbis
 
 		public static unsafe void* FromBitmapToRaw(int width, int height, int stride, nint data)
 		{
-			void* ptr = NativeMethods.malloc((uint)(width * height));
-			byte* ptr2 = (byte*)(void*)(IntPtr)data;
-			byte* ptr3 = (byte*)ptr;
+			void* raw = NativeMethods.malloc((uint)(width * height));
+			byte* source = (byte*)data;
+			byte* target = (byte*)raw;
 			for (int i = 0; i < height; i++)
 			{
-				NativeMethods.memcpy(ptr3, ptr2, (uint)width);
-				ptr2 += stride;
-				ptr3 += width;
+				NativeMethods.memcpy(target, source, (uint)width);
+				source += stride;
+				target += width;
 			}
-			return ptr;
+			return raw;
 		}
 
 		public static Bitmap LoadFileIntoBitmap(string filename)
 		{
 			Bitmap bitmap = null;
 			FileStream fileStream = null;
-			byte[] array = null;
+			byte[] wsq = null;
 			if (filename.Trim().ToLower().EndsWith(".bmp"))
 			{
 				bitmap = (Bitmap)Image.FromFile(filename);
@@ -61,15 +60,11 @@ namespace Nbis
 			{
 				FileInfo fileInfo = new FileInfo(filename);
 				fileStream = fileInfo.OpenRead();
-				int num = (int)fileStream.Length;
-				array = new byte[num];
-				fileStream.Read(array, 0, num);
+				int length = (int)fileStream.Length;
+				wsq = new byte[length];
+				fileStream.Read(wsq, 0, length);
 				fileStream.Close();
-				bitmap = Wsq.FromWsqToBitmap(array);
-				using (fileStream)
-				{
-					array = null;
-				}
+				bitmap = Wsq.FromWsqToBitmap(wsq);
 			}
 			return bitmap;
 		}
